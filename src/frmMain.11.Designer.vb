@@ -1,0 +1,51 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtServo2Dichroic5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo2Dichroic4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo3Dichroic6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo3Dichroic5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo3Dichroic4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo3Dichroic3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo3Dichroic2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo3Dichroic1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo3Dichroic0 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo4Dichroic6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo4Dichroic5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo4Dichroic4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo4Dichroic3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo4Dichroic2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo4Dichroic1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo4Dichroic0 As System.Windows.Forms.TextBox
+    Friend WithEvents picServo234 As System.Windows.Forms.PictureBox
+    Friend WithEvents picServo01 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtServo1Dichroic3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo1Dichroic2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo1Dichroic1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo1Dichroic0 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo0Dichroic3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo0Dichroic2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo0Dichroic1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo0Dichroic0 As System.Windows.Forms.TextBox
+    Friend WithEvents grpDichroicNames As System.Windows.Forms.GroupBox
+    Friend WithEvents grpSaveLoad As System.Windows.Forms.GroupBox
+    Friend WithEvents txtSystemID As System.Windows.Forms.TextBox
+    Friend WithEvents lblSystemID As dragonGL.dragonGL
+    Friend WithEvents btnLoad As dragonGB.dragonGB
+    Friend WithEvents btnSave As dragonGB.dragonGB
+    Friend WithEvents lblDate As dragonGL.dragonGL
+    Friend WithEvents txtDate As System.Windows.Forms.TextBox
+    Friend WithEvents lblObjectiveSelect As dragonGL.dragonGL
+    Friend WithEvents grpObjectiveSelect As System.Windows.Forms.GroupBox
+    Friend WithEvents rboObjective1 As System.Windows.Forms.RadioButton
+    Friend WithEvents rboObjective2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rboObjective0 As System.Windows.Forms.RadioButton
+    Friend WithEvents rboObjective3 As System.Windows.Forms.RadioButton
+    Friend WithEvents rboObjective4 As System.Windows.Forms.RadioButton
+    Friend WithEvents rboObjective5 As System.Windows.Forms.RadioButton
+    Friend WithEvents lblObjective5 As dragonGL.dragonGL
+    Friend WithEvents lblObjective4 As dragonGL.dragonGL
+    Friend WithEvents lblObjective3 As dragonGL.dragonGL
+    Friend WithEvents lblObjective2 As dragonGL.dragonGL
+    Friend WithEvents lblObjective1 As dragonGL.dragonGL
+End Class

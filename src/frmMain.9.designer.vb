@@ -1,0 +1,50 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtServo2DutyCycle0 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo1DutyCycle0 As System.Windows.Forms.TextBox
+    Friend WithEvents lblServo3 As dragonGL.dragonGL
+    Friend WithEvents lblServo2 As dragonGL.dragonGL
+    Friend WithEvents lblServo1 As dragonGL.dragonGL
+    Friend WithEvents lblServo0 As dragonGL.dragonGL
+    Friend WithEvents txtServo0DutyCycle0 As System.Windows.Forms.TextBox
+    Friend WithEvents btnMotor0RelativeP1000 As dragonGB.dragonGB
+    Friend WithEvents btnMotor0RelativeP100 As dragonGB.dragonGB
+    Friend WithEvents btnMotor0RelativeP10 As dragonGB.dragonGB
+    Friend WithEvents btnMotor0RelativeN10 As dragonGB.dragonGB
+    Friend WithEvents btnMotor0Home As dragonGB.dragonGB
+    Friend WithEvents btnMotor0RelativeN100 As dragonGB.dragonGB
+    Friend WithEvents btnMotor0RelativeN1000 As dragonGB.dragonGB
+    Friend WithEvents btnMotor1RelativeP1 As dragonGB.dragonGB
+    Friend WithEvents btnMotor0RelativeP1 As dragonGB.dragonGB
+    Friend WithEvents btnMotor1RelativeN1 As dragonGB.dragonGB
+    Friend WithEvents btnMotor0RelativeN1 As dragonGB.dragonGB
+    Friend WithEvents btnMotor1RelativeP1000 As dragonGB.dragonGB
+    Friend WithEvents btnMotor1RelativeP100 As dragonGB.dragonGB
+    Friend WithEvents btnMotor1RelativeP10 As dragonGB.dragonGB
+    Friend WithEvents btnMotor1RelativeN10 As dragonGB.dragonGB
+    Friend WithEvents btnMotor1Home As dragonGB.dragonGB
+    Friend WithEvents btnMotor1RelativeN100 As dragonGB.dragonGB
+    Friend WithEvents btnMotor1RelativeN1000 As dragonGB.dragonGB
+    Friend WithEvents btnStepperCoordinate8 As dragonGB.dragonGB
+    Friend WithEvents btnStepperCoordinate6 As dragonGB.dragonGB
+    Friend WithEvents btnStepperCoordinate7 As dragonGB.dragonGB
+    Friend WithEvents btnStepperCoordinate5 As dragonGB.dragonGB
+    Friend WithEvents btnStepperCoordinate4 As dragonGB.dragonGB
+    Friend WithEvents btnStepperCoordinate2 As dragonGB.dragonGB
+    Friend WithEvents btnStepperCoordinate3 As dragonGB.dragonGB
+    Friend WithEvents btnStepperCoordinate1 As dragonGB.dragonGB
+    Friend WithEvents btnStepperCoordinate0 As dragonGB.dragonGB
+    Friend WithEvents rboStepperStoreCoordinate As System.Windows.Forms.RadioButton
+    Friend WithEvents rboStepperRecallPosition As System.Windows.Forms.RadioButton
+    Friend WithEvents grpServoSelect As System.Windows.Forms.GroupBox
+    Friend WithEvents grpServo2 As System.Windows.Forms.GroupBox
+    Friend WithEvents grpStepper0 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblServoPosition9 As dragonGL.dragonGL
+    Friend WithEvents lblServoPosition8 As dragonGL.dragonGL
+    Friend WithEvents txtServo5DutyCycle9 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo4DutyCycle9 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo5DutyCycle8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo4DutyCycle8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtServo3DutyCycle9 As System.Windows.Forms.TextBox
+End Class
