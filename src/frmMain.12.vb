@@ -1,7 +1,6 @@
 Imports System
 Imports System.Threading
 Imports System.Math
-Imports System.String
 Imports dragonGL.dragonGL
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
