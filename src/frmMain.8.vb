@@ -63,6 +63,8 @@ Partial Public Class frmMain
                         clsC10.GetProgrammedMotorLocation(locationCount)
                     Next
                 Next
+                ' ConfigureUI shows objective 0 again, so the controller selects it too.
+                clsC10.SetObjectiveLensIndex(0)
                 'Read in motor performance from INI file
                 Dim arrValues() As String = {String.Empty, String.Empty, String.Empty, String.Empty, String.Empty, String.Empty}
                 arrValues(0) = INIAccess.INIRead(strINIFile, "motor", "motor0_ac", "-1")
