@@ -161,9 +161,8 @@ Namespace dragonHSB
             Dim g As Graphics = e.Graphics
             g.Clear(SystemColors.ControlLight)
             Dim arrow As Integer = ArrowWidth
-            Dim right As New Rectangle(Width - arrow, 0, arrow, Height)
             ControlPaint.DrawScrollButton(g, New Rectangle(0, 0, arrow, Height), ScrollButton.Left, ButtonState.Normal)
-            ControlPaint.DrawScrollButton(g, right, ScrollButton.Right, ButtonState.Normal)
+            ControlPaint.DrawScrollButton(g, New Rectangle(Width - arrow, 0, arrow, Height), ScrollButton.Right, ButtonState.Normal)
             ControlPaint.DrawButton(g, New Rectangle(ThumbLeft, 0, ThumbWidth, Height), ButtonState.Normal)
         End Sub
     End Class

@@ -20,6 +20,13 @@ Public Class JobTests
         Return PumpUntil(Function() form.txtStepperMotor0Position.Text = x AndAlso form.txtStepperMotor1Position.Text = y, 3000)
     End Function
 
+    Private Shared Sub TypeApertures(ByVal form As frmMain, ByVal ax As String, ByVal ay As String, ByVal dx As String, ByVal dy As String)
+        form.txtApertureAMotor0.Text = ax
+        form.txtApertureAMotor1.Text = ay
+        form.txtApertureDMotor0.Text = dx
+        form.txtApertureDMotor1.Text = dy
+    End Sub
+
     Private Shared Sub MoveTo(ByVal form As frmMain, ByVal x As String, ByVal y As String)
         form.txtAbsoluteStepperMotor0Position.Text = x
         form.txtAbsoluteStepperMotor1Position.Text = y
@@ -204,10 +211,7 @@ Public Class JobTests
     Public Sub J09_ApertureCalculatorAndItsMistakes()
         Run(Sub()
                 Dim form As frmMain = Window()
-                form.txtApertureAMotor0.Text = "1000"
-                form.txtApertureAMotor1.Text = "2000"
-                form.txtApertureDMotor0.Text = "9000"
-                form.txtApertureDMotor1.Text = "2000"
+                TypeApertures(form, "1000", "2000", "9000", "2000")
                 Click(form.btnCalculateApertureCoordinates)
                 Dim lines As List(Of String) = form.lstApertureCoordinateCalculator.Items.Cast(Of String)().ToList()
                 Assert.Equal(9, lines.Count)
@@ -250,10 +254,7 @@ Public Class JobTests
 
                 form = Connected()
                 form.rboObjective6.Checked = True
-                form.txtApertureAMotor0.Text = "1000"
-                form.txtApertureAMotor1.Text = "2000"
-                form.txtApertureDMotor0.Text = "9000"
-                form.txtApertureDMotor1.Text = "2000"
+                TypeApertures(form, "1000", "2000", "9000", "2000")
                 Click(form.btnCalculateApertureCoordinates)
                 Click(form.btnStoreCoordinates)
                 Assert.Equal(2, Dialogs.Count)
