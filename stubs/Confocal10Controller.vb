@@ -86,9 +86,8 @@ Friend Class Confocal10Controller
                         Next
                     End If
                     Return LimitLine(motors(0)) & LimitLine(motors(1))
-                Case "Sn"
-                    Return YesNo(MotorAt(args, 0).HomingSince.HasValue) & LineEnd
-                Case "Si"
+                Case "Sn", "Si"
+                    ' Only homing moves a motor for longer than a command takes.
                     Return YesNo(MotorAt(args, 0).HomingSince.HasValue) & LineEnd
                 Case "Sb"
                     Return YesNo(False) & LineEnd

@@ -475,6 +475,7 @@ Public Class JobTests
                 Assert.Equal(form.txtMotor0Position08.Text, INIAccess.INIRead(file, "objective0", "coord8_x", ""))
                 Assert.Equal(form.txtMotor1Acceleration.Text, CDbl(INIAccess.INIRead(file, "motor", "motor1_ac", "")).ToString("0.00"))
                 Assert.Equal("30" & ChrW(&HB5) & "m", INIAccess.INIRead(file, "aperture", "name0", ""))
+                System.IO.File.Delete(file)
             End Sub)
     End Sub
 
@@ -505,6 +506,7 @@ Public Class JobTests
                 Assert.Equal("30" & ChrW(&HB5) & "m", form.txtPosition0Name.Text)
                 Send(form, "Os")
                 Assert.Equal("    0" & vbLf & vbCr, ReplyTo(form, "Os"))
+                System.IO.File.Delete(file)
             End Sub)
     End Sub
 End Class

@@ -42,6 +42,7 @@ Public Class RuleTests
                 Assert.Contains(StatusLines(form), Function(line) line.StartsWith("Sending string ""Mn 0 -1.00 "))
                 Assert.Equal("-1.00", form.txtMotor0Acceleration.Text)
                 Assert.Equal("-1", form.txtSystemID.Text)
+                System.IO.File.Delete(file)
             End Sub)
     End Sub
 
