@@ -26,11 +26,11 @@ Public Class INIAccess
         Dim lines As New List(Of String)
         If System.IO.File.Exists(file) Then lines.AddRange(System.IO.File.ReadAllLines(file))
         Dim entry As String = key & "=" & value
-        Dim index As Integer = FindKey(lines.ToArray(), section, key)
+        Dim index As Integer = FindKey(lines, section, key)
         If index >= 0 Then
             lines(index) = entry
         Else
-            Dim header As Integer = FindSection(lines.ToArray(), section)
+            Dim header As Integer = FindSection(lines, section)
             If header < 0 Then
                 lines.Add("[" & section & "]")
                 lines.Add(entry)
@@ -41,8 +41,8 @@ Public Class INIAccess
         System.IO.File.WriteAllLines(file, lines)
     End Sub
 
-    Private Shared Function FindSection(ByVal lines As String(), ByVal section As String) As Integer
-        For i As Integer = 0 To lines.Length - 1
+    Private Shared Function FindSection(ByVal lines As IList(Of String), ByVal section As String) As Integer
+        For i As Integer = 0 To lines.Count - 1
             If String.Equals(lines(i).Trim(), "[" & section & "]", StringComparison.OrdinalIgnoreCase) Then Return i
         Next
         Return -1
@@ -64,10 +64,10 @@ Public Class INIAccess
     ''' <summary>
     ''' The line index of key within [section], or -1.
     ''' </summary>
-    Private Shared Function FindKey(ByVal lines As String(), ByVal section As String, ByVal key As String) As Integer
+    Private Shared Function FindKey(ByVal lines As IList(Of String), ByVal section As String, ByVal key As String) As Integer
         Dim header As Integer = FindSection(lines, section)
         If header < 0 Then Return -1
-        For i As Integer = header + 1 To lines.Length - 1
+        For i As Integer = header + 1 To lines.Count - 1
             Dim line As String = lines(i).Trim()
             If line.StartsWith("[") Then Exit For
             Dim equals As Integer = line.IndexOf("="c)

@@ -33,19 +33,6 @@ Public Class JobTests
         Click(form.btnMoveAbsolute)
     End Sub
 
-    ''' <summary>
-    ''' Selects another objective and then objective n, so that its row is read again.
-    ''' </summary>
-    Private Shared Sub SelectObjective(ByVal form As frmMain, ByVal n As Integer)
-        CType(form.Controls.Find("rboObjective" & ((n + 1) Mod 8), True)(0), RadioButton).Checked = True
-        CType(form.Controls.Find("rboObjective" & n, True)(0), RadioButton).Checked = True
-    End Sub
-
-    Private Shared Sub SelectServo(ByVal form As frmMain, ByVal n As Integer)
-        CType(form.Controls.Find("rboServo" & ((n + 1) Mod 6), True)(0), RadioButton).Checked = True
-        CType(form.Controls.Find("rboServo" & n, True)(0), RadioButton).Checked = True
-    End Sub
-
     <Fact>
     Public Sub J01_StartOpensTheWindowTitledWithEveryCaption()
         Run(Sub()

@@ -67,11 +67,9 @@ Public Class RuleTests
     Public Sub LocationNamesKeepInnerQuotesAndShowForObjectiveZero()
         Run(Sub()
                 Dim form As frmMain = Connected()
-                form.rboObjective1.Checked = True
-                form.rboObjective0.Checked = True
+                SelectObjective(form, 0)
                 Send(form, "Pa 1 5 6 it's 'A'")
-                form.rboObjective1.Checked = True
-                form.rboObjective0.Checked = True
+                SelectObjective(form, 0)
                 Assert.Equal("it's 'A'", form.txtPosition1Name.Text)
                 Assert.Equal("6", form.txtMotor1Position01.Text)
             End Sub)

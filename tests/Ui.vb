@@ -107,6 +107,19 @@ Friend Module Ui
         Return form
     End Function
 
+    ''' <summary>
+    ''' Selects another objective and then objective n, so that its row is read again.
+    ''' </summary>
+    Public Sub SelectObjective(ByVal form As frmMain, ByVal n As Integer)
+        CType(form.Controls.Find("rboObjective" & ((n + 1) Mod 8), True)(0), RadioButton).Checked = True
+        CType(form.Controls.Find("rboObjective" & n, True)(0), RadioButton).Checked = True
+    End Sub
+
+    Public Sub SelectServo(ByVal form As frmMain, ByVal n As Integer)
+        CType(form.Controls.Find("rboServo" & ((n + 1) Mod 6), True)(0), RadioButton).Checked = True
+        CType(form.Controls.Find("rboServo" & n, True)(0), RadioButton).Checked = True
+    End Sub
+
     Public Sub Pump(ByVal milliseconds As Integer)
         PumpUntil(Function() False, milliseconds)
     End Sub
