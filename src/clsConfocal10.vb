@@ -353,8 +353,8 @@ Public Class clsConfocal10
     End Sub
 
     Public Sub ReadC10(ByVal command As String, ByVal gsMode As String)
-        ' The purges sit inside this Try, so they run only when reply handling finishes without
-        ' throwing. An exception from any parser below is discarded silently.
+        ' The purges sit in Finally, so they run whether or not a parser below throws; an
+        ' exception is reported in a message box.
         Try
             'How many bytes are waiting in the receive queue ?
             intBytesInRxQueue = Get_USB_Device_Queue_Status()
@@ -374,7 +374,7 @@ Public Class clsConfocal10
 
                 ' Dispatch uses the code of the command that was sent, not anything in the reply.
                 ' Two constants sharing a code, such as both "Os" entries, reach the same case.
-                Select Case command.Substring(0, 2)
+                Select Case Left(command, 2)
 
                     ' Stored under activeDichroicMarker. GetDichroicName does not set that marker,
                     ' so the caller or SetDichroicName must set it first.
@@ -663,13 +663,14 @@ Public Class clsConfocal10
 
                 End Select
             End If
-
+        Catch ex As Exception
+            MsgBox("ReadC10:(" + command + ")" + ex.Message + vbCrLf + ex.StackTrace)
+        Finally
             'reset the receive buffer. 
             Purge_USB_Device_In()
 
             'reset the transmit buffer.
             Purge_USB_Device_Out()
-        Catch ex As Exception
         End Try
     End Sub
 
@@ -699,9 +700,9 @@ Public Class clsConfocal10
 
 
             ' Sn and Rn sends are logged to the same lists where ReadC10 logs their replies.
-            If (command.Substring(0, 2) = Cmd.IsMotorHoming) Then
+            If (Left(command, 2) = Cmd.IsMotorHoming) Then
                 frmMain.UpdateHomingTimerEventsListBox("Sending string " + Chr(34) + command + Chr(34))
-            ElseIf (command.Substring(0, 2) = Cmd.GetMotorPosition) Then
+            ElseIf (Left(command, 2) = Cmd.GetMotorPosition) Then
                 frmMain.UpdatePositionTimerEventsListBox("Sending string " + Chr(34) + command + Chr(34))
             Else
                 frmMain.UpdateStatusListBox(0, "Sending string " + Chr(34) + command + Chr(34))

@@ -327,22 +327,22 @@ Partial Public Class frmMain
 
             If strText.Length > 0 Then
                 'set motor mn related checks
-                If strText.Substring(0, 2) = "Mn" Then
+                If strText.StartsWith("Mn") Then
                     blnMnCommandCleared = False
                 End If
 
                 'set dichroic related properties
-                If strText.Substring(0, 2) = "Pt" Then
-                    ' The dichroic index is the two characters after "Pt " with a trailing space
-                    ' trimmed, so "Pt 7 " gives 7 and "Pt 12" gives 12.
-                    activeDichroicMarker = CInt(strText.Substring(3, 2).TrimEnd(CChar(" ")))
+                If strText.StartsWith("Pt") Then
+                    ' The dichroic index is the one or two characters after "Pt " with a trailing
+                    ' space trimmed, so "Pt 7" and "Pt 7 " give 7 and "Pt 12" gives 12.
+                    activeDichroicMarker = CInt(Mid(strText, 4, 2).TrimEnd(CChar(" ")))
                 End If
 
                 'send text command
                 Call clsC10.SendC10(strText, True, "")
 
                 'if test was a homing command, set arrays
-                If strText.Substring(0, 2) = "Ho" Then
+                If strText.StartsWith("Ho") Then
                     If strText.Length > "Ho".Length Then
                         ' The character after "Ho " picks the motor: 0 or 1 homes that motor, and
                         ' 2 homes both. Any other digit sets no flags and starts no homing timer.
@@ -367,7 +367,7 @@ Partial Public Class frmMain
                 End If
 
                 'if test was a set manual motor position command, set arrays
-                If strText.Substring(0, 2) = "Mn" Then
+                If strText.StartsWith("Mn") Then
                     'wait for command to come in
                     Thread.Sleep(2500)
                     'clear to proceed

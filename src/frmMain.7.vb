@@ -50,7 +50,7 @@ Partial Public Class frmMain
             xc = CType(txtApertureDMotor0.Text, Double)
             yc = CType(txtApertureDMotor1.Text, Double)
 
-            ' Correct for division-by-zero
+            ' Equal motor 0 values are refused
             If xa = xc Then
                 MessageBox.Show("Cannot have the same values for Motor 0 (x)!", "Coordinate Calculator", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
                 ' This returns before the listbox is cleared and before the flag is set, so the
@@ -68,7 +68,7 @@ Partial Public Class frmMain
             ' SECTION CONTAINING THE CALCULATION
             '
             ' m is the angle of the line of sight from aperture A to aperture D
-            m = Math.Atan((yc - ya) / (xc - xa)) 'This is tan(x) = sin(x)/ cos (x)
+            m = Math.Atan2(yc - ya, xc - xa) 'The angle from A toward D, in any quadrant
 
             ' Step 1a: Calculate alpha, the angle of the larger triangle
             x_t = Math.Atan(L1 / L2)
@@ -100,10 +100,9 @@ Partial Public Class frmMain
 
             ' Secondary aperture (LOC+1) -- Long vector
             q(0) = xa + (1 * d1 * Math.Cos(m))
-            ' Math.Atan returns only −π/2 to π/2, so cos(m) is never negative and the A→D row
-            ' always advances toward larger motor 0 values. For example, A = (1000, 2000) and D
-            ' entered at (9000, 2000) give m = 0, so B = (3500, 2000), C = (6000, 2000) and D =
-            ' (8500, 2000).
+            ' Math.Atan2 keeps the quadrant, so the A→D row advances toward the entered D. For
+            ' example, A = (1000, 2000) and D entered at (9000, 2000) give m = 0, so B = (3500,
+            ' 2000), C = (6000, 2000) and D = (8500, 2000).
             q(1) = ya + (1 * d1 * Math.Sin(m))
 
             calculatedApertureCoordinates(0, 1) = CType(q(0), Integer) 'Motor 0

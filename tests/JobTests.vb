@@ -216,6 +216,10 @@ Public Class JobTests
                 Click(form.btnCalculateApertureCoordinates)
                 Assert.Equal(2, Dialogs.Count)
                 Assert.Equal(lines, form.lstApertureCoordinateCalculator.Items.Cast(Of String)())
+
+                TypeApertures(form, "9000", "2000", "1000", "2000")
+                Click(form.btnCalculateApertureCoordinates)
+                Assert.Equal("Aperture D (80" & micro & "1500,2000)", form.lstApertureCoordinateCalculator.Items(3))
             End Sub)
     End Sub
 
@@ -419,6 +423,8 @@ Public Class JobTests
                 Assert.Contains("Sending string ""Mo 0""", StatusLines(form))
                 Send(form, "Ho 2")
                 Assert.True(form.tmrMotor0Homing.Enabled AndAlso form.tmrMotor1Homing.Enabled)
+                Send(form, "Mo 5")
+                Assert.StartsWith("ReadC10:(Mo 5)", Dialogs.Single())
                 Send(form, "")
                 Assert.Equal("cannot send null command", StatusLines(form).Last())
             End Sub)

@@ -81,6 +81,9 @@ Public Class RuleTests
                 Dim form As frmMain = Connected()
                 Send(form, "Pt 12 FITC")
                 Assert.Equal("FITC", form.txtServo2Dichroic4.Text)
+                Send(form, "Pt 7")
+                Assert.Contains("Sending string ""Pt 7""", StatusLines(form))
+                Assert.Empty(Dialogs)
             End Sub)
     End Sub
 End Class
