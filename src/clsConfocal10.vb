@@ -6,7 +6,6 @@ Imports dragonGL
 ''' </summary>
 Public Class clsConfocal10
     Inherits FTDIUSBDevice
-    Private clsFrmMain As frmMain
     Private intBytesInRxQueue As Integer = 0
     Private intBytesReceived As Integer = 0
     Private response As String = String.Empty
@@ -28,7 +27,7 @@ Public Class clsConfocal10
         Public Const GetMotorPosition As String = "Rn"
         Public Const GetMotorStatus As String = "Sr"
         Public Const GetObjectiveLensIndex As String = "Os"
-        Public Const GetProgramedMotorLocation As String = "Li"
+        Public Const GetProgrammedMotorLocation As String = "Li"
         Public Const GetTrapInformation As String = "Db"
         Public Const HomeMotor As String = "Ho"
         Public Const InitializeMotor As String = "Ir"
@@ -51,15 +50,15 @@ Public Class clsConfocal10
     End Structure
 
     ''' <summary>
-    ''' Rounds to sigDigits decimal places, so FormatLength(1.23456, 2) gives "1.23". A sigDigits
+    ''' Rounds to decimalPlaces places, so FormatLength(1.23456, 2) gives "1.23". A decimalPlaces
     ''' outside 0 to 4 returns an empty string, which leaves an empty field in the command. Format
     ''' follows the current culture's decimal separator.
     ''' </summary>
-    Private Function FormatLength(ByVal data As Double, ByVal sigDigits As Integer) As String
+    Private Function FormatLength(ByVal data As Double, ByVal decimalPlaces As Integer) As String
         Try
             Dim strFormattedData As String = String.Empty
 
-            Select Case sigDigits
+            Select Case decimalPlaces
                 Case 0
                     strFormattedData = Format(data, "0")
                 Case 1
@@ -164,7 +163,7 @@ Public Class clsConfocal10
 
     Public Sub GetProgrammedMotorLocation(ByVal locationSelect As Integer)
         Try
-            Dim command As String = Cmd.GetProgramedMotorLocation & " " & locationSelect
+            Dim command As String = Cmd.GetProgrammedMotorLocation & " " & locationSelect
 
             SendC10(command, True, "GET")
         Catch ex As Exception
@@ -449,17 +448,17 @@ Public Class clsConfocal10
                         pos = CInt(response.Substring(0, response.Length - 2))
                         frmMain.UpdateCurrentStepperMotorPosition(motorSelect, pos)
 
-                    Case Cmd.GetProgramedMotorLocation
+                    Case Cmd.GetProgrammedMotorLocation
                         frmMain.UpdateStatusListBox(0, "    " + response)
 
                         ' posMarks start at 0, so a missing delimiter makes one of the Substring
                         ' calls below throw. The first '(', ',' and ')' anywhere in the reply must
-                        ' be the ones around the index and value.
+                        ' be the ones around the two coordinates.
                         Dim posMarks(4) As Integer
                         Dim i As Integer
-                        Dim index As Integer
-                        Dim value0 As Integer
-                        Dim value3 As String
+                        Dim xCoord As Integer
+                        Dim yCoord As Integer
+                        Dim locationName As String
 
                         For i = 0 To response.Length - 1
                             If (response.Substring(i, 1) = "(") Then
@@ -482,11 +481,11 @@ Public Class clsConfocal10
                             End If
                         Next i
 
-                        index = CInt(response.Substring(posMarks(0) + 1, posMarks(1) - posMarks(0)))
-                        ' The value starts two characters after the comma and ends before ')'. For
-                        ' "(3, 120)" the comma is at 2 and ')' at 7, so this takes Substring(4,
-                        ' 3), which is "120".
-                        value0 = CInt(response.Substring(posMarks(1) + 2, posMarks(2) - posMarks(1) - 2))
+                        xCoord = CInt(response.Substring(posMarks(0) + 1, posMarks(1) - posMarks(0)))
+                        ' The y coordinate starts two characters after the comma and ends before
+                        ' ')'. For "(3, 120)" the comma is at 2 and ')' at 7, so this takes
+                        ' Substring(4, 3), which is "120".
+                        yCoord = CInt(response.Substring(posMarks(1) + 2, posMarks(2) - posMarks(1) - 2))
 
                         For i = 0 To response.Length - 1
                             If (response.Substring(i, 1) = "'") Then
@@ -504,9 +503,9 @@ Public Class clsConfocal10
 
                         ' The name is everything between the first and the last single quote, so
                         ' quotes inside the name are kept.
-                        value3 = response.Substring(posMarks(3) + 1, posMarks(4) - posMarks(3) - 1)
+                        locationName = response.Substring(posMarks(3) + 1, posMarks(4) - posMarks(3) - 1)
 
-                        frmMain.UpdateProgrammedMotorLocationFields(index, value0, value3)
+                        frmMain.UpdateProgrammedMotorLocationFields(xCoord, yCoord, locationName)
 
                     ' This parser runs for both the bare "Ho" sent by HomeMotor(-1) and for "Ho
                     ' n", because gsMode is not checked here.
@@ -519,8 +518,8 @@ Public Class clsConfocal10
                         ' overflows linefeedLocations.
                         Dim linefeedLocations As Integer() = {-1, -1}
                         Dim i As Integer
-                        Dim result0 As String
-                        Dim result1 As String
+                        Dim line0 As String
+                        Dim line1 As String
 
                         For i = 0 To response.Length - 1
                             If (response.Substring(i, 1) = Chr(10)) Then
@@ -529,33 +528,33 @@ Public Class clsConfocal10
                             End If
                         Next i
 
-                        result0 = response.Substring(0, linefeedLocations(0))
+                        line0 = response.Substring(0, linefeedLocations(0))
                         ' The second line starts two characters after the first line feed. The
                         ' first line ends just before that line feed.
-                        result1 = response.Substring(linefeedLocations(0) + 2, _
+                        line1 = response.Substring(linefeedLocations(0) + 2, _
                                     linefeedLocations(1) - linefeedLocations(0) - 2)
 
-                        Dim end0Counter As Integer = 0
-                        Dim end1Counter As Integer = 0
+                        Dim space0Counter As Integer = 0
+                        Dim space1Counter As Integer = 0
                         ' Each line may hold at most two spaces; a third overflows its two-slot
                         ' array.
-                        Dim end0Locations As Integer() = {-1, -1}
-                        Dim end1Locations As Integer() = {-1, -1}
+                        Dim space0Locations As Integer() = {-1, -1}
+                        Dim space1Locations As Integer() = {-1, -1}
 
-                        For i = 0 To result0.Length - 1
+                        For i = 0 To line0.Length - 1
 
-                            If (result0.Substring(i, 1) = " ") Then
-                                end0Locations(end0Counter) = i
-                                end0Counter = end0Counter + 1
+                            If (line0.Substring(i, 1) = " ") Then
+                                space0Locations(space0Counter) = i
+                                space0Counter = space0Counter + 1
                             End If
 
                         Next i
 
-                        For i = 0 To result1.Length - 1
+                        For i = 0 To line1.Length - 1
 
-                            If (result1.Substring(i, 1) = " ") Then
-                                end1Locations(end1Counter) = i
-                                end1Counter = end1Counter + 1
+                            If (line1.Substring(i, 1) = " ") Then
+                                space1Locations(space1Counter) = i
+                                space1Counter = space1Counter + 1
                             End If
 
                         Next i
@@ -563,19 +562,19 @@ Public Class clsConfocal10
                         ' A "?" in a line leaves that motor's limit fields untouched. The same
                         ' array goes to both updates: slots 0 and 1 are filled for motor 0, and
                         ' slots 2 and 3 for motor 1.
-                        If (result0.Contains("?") = False) Then
-                            stringValues(0) = result0.Substring(1, end0Locations(1) - 1)
-                            stringValues(1) = result0.Substring(end0Locations(1) + 1, _
-                            result0.Length - end0Locations(1) - 1)
+                        If (line0.Contains("?") = False) Then
+                            stringValues(0) = line0.Substring(1, space0Locations(1) - 1)
+                            stringValues(1) = line0.Substring(space0Locations(1) + 1, _
+                            line0.Length - space0Locations(1) - 1)
                             frmMain.UpdateMotorLimitFields(0, stringValues)
                         End If
 
-                        If (result1.Contains("?") = False) Then
-                            stringValues(2) = result1.Substring(1, _
-                        end1Locations(1) - 1)
+                        If (line1.Contains("?") = False) Then
+                            stringValues(2) = line1.Substring(1, _
+                        space1Locations(1) - 1)
 
-                            stringValues(3) = result1.Substring(end1Locations(1) + 1, _
-                            result1.Length - end1Locations(1) - 1)
+                            stringValues(3) = line1.Substring(space1Locations(1) + 1, _
+                            line1.Length - space1Locations(1) - 1)
                             frmMain.UpdateMotorLimitFields(1, stringValues)
                         End If
 
