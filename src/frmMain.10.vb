@@ -105,8 +105,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnStoreCoordinates_Click(sender As Object, e As EventArgs) Handles btnStoreCoordinates.Click
-        Dim DialogOption0 As System.Windows.Forms.DialogResult
-        Dim MarkerA As Integer
+        Dim result As System.Windows.Forms.DialogResult
+        Dim locationCount As Integer
 
         Try
             ' Storing is refused until blnCoordinatesCalculated is True, so
@@ -115,24 +115,24 @@ Partial Public Class frmMain
                 System.Windows.Forms.MessageBox.Show("Coordinates need to be calculated first!", "Coordinate Calculator", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation, System.Windows.Forms.MessageBoxDefaultButton.Button1)
             Else
                 ' Choosing No leaves every stored coordinate untouched.
-                DialogOption0 = System.Windows.Forms.MessageBox.Show("Overwrite stored coordinates for Objective " & activeObjectiveMarker & "?", "Coordinate Calculator", System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Exclamation, System.Windows.Forms.MessageBoxDefaultButton.Button1)
-                If (DialogOption0 = System.Windows.Forms.DialogResult.Yes) Then
+                result = System.Windows.Forms.MessageBox.Show("Overwrite stored coordinates for Objective " & activeObjectiveMarker & "?", "Coordinate Calculator", System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Exclamation, System.Windows.Forms.MessageBoxDefaultButton.Button1)
+                If (result = System.Windows.Forms.DialogResult.Yes) Then
                     ' Repaints the form so the closed dialog is cleared before the loop of device
                     ' calls blocks the UI thread.
                     Me.Refresh()
                     ' Writes all 9 locations, 0 to 8, under the active objective.
                     ' activeLocationMarker is left at 8 afterwards.
-                    For MarkerA = 0 To 8 Step 1
-                        activeLocationMarker = MarkerA
+                    For locationCount = 0 To 8 Step 1
+                        activeLocationMarker = locationCount
                         ' Row 0 and row 1 of calculatedApertureCoordinates are the two values
                         ' written for each location, so the array needs at least 9 columns (0 to
                         ' 8). An exception partway through leaves the earlier locations already
                         ' overwritten.
-                        clsC10.ProgramMotorLocationAlt(activeLocationMarker, calculatedApertureCoordinates(0, MarkerA), calculatedApertureCoordinates(1, MarkerA), String.Empty)
+                        clsC10.ProgramMotorLocationAlt(activeLocationMarker, calculatedApertureCoordinates(0, locationCount), calculatedApertureCoordinates(1, locationCount), String.Empty)
                         ' Each location is read back straight after it is written, before the next
                         ' write.
                         clsC10.GetProgrammedMotorLocation(activeLocationMarker)
-                    Next MarkerA
+                    Next locationCount
                 End If
             End If
             AvertControlFocus()
@@ -150,23 +150,23 @@ Partial Public Class frmMain
 #Region "Position Recall and Storage Buttons"
 
     Private Sub btnStorePositions_Click(sender As Object, e As EventArgs) Handles btnStorePositions.Click
-        Dim DialogOption1 As System.Windows.Forms.DialogResult
-        Dim MarkerB As Integer
+        Dim result As System.Windows.Forms.DialogResult
+        Dim positionCount As Integer
 
         Try
             ' Storing is refused until blnPositionsCalculated is True.
             If blnPositionsCalculated = False Then
                 System.Windows.Forms.MessageBox.Show("Positions need to be calculated first!", "Position Calculator", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation, System.Windows.Forms.MessageBoxDefaultButton.Button1)
             Else
-                DialogOption1 = System.Windows.Forms.MessageBox.Show("Overwrite stored positions for Servo " & activeServoMarker & "?", "Position Calculator", System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Exclamation, System.Windows.Forms.MessageBoxDefaultButton.Button1)
-                If (DialogOption1 = System.Windows.Forms.DialogResult.Yes) Then
+                result = System.Windows.Forms.MessageBox.Show("Overwrite stored positions for Servo " & activeServoMarker & "?", "Position Calculator", System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Exclamation, System.Windows.Forms.MessageBoxDefaultButton.Button1)
+                If (result = System.Windows.Forms.DialogResult.Yes) Then
                     Me.Refresh()
                     ' Ten positions, 0 to 9, so calculatedServoPositions needs at least 10
                     ' entries. All go to whatever activeServoMarker already holds, which the servo
                     ' radio handlers keep current.
-                    For MarkerB = 0 To 9 Step 1
-                        clsC10.SetServoPositionDutyCycle(activeServoMarker, MarkerB, calculatedServoPositions(MarkerB))
-                    Next MarkerB
+                    For positionCount = 0 To 9 Step 1
+                        clsC10.SetServoPositionDutyCycle(activeServoMarker, positionCount, calculatedServoPositions(positionCount))
+                    Next positionCount
                     ' Only one read-back, after all ten writes, unlike the stepper store which
                     ' reads back after each location.
                     clsC10.GetServoPositionDutyCycle(activeServoMarker)
@@ -314,7 +314,7 @@ Partial Public Class frmMain
 
 
     Private Sub rboObjective0_CheckedChanged(sender As Object, e As EventArgs) Handles rboObjective0.CheckedChanged
-        Dim MarkerA As Integer
+        Dim locationCount As Integer
 
         Try
             ' CheckedChanged fires on both the radio being cleared and the one being set. Checking
@@ -325,10 +325,10 @@ Partial Public Class frmMain
                 ' for the newly selected objective.
                 clsC10.SetObjectiveLensIndex(activeObjectiveMarker)
                 ' Refreshes all 9 locations, 0 to 8; activeLocationMarker ends at 8.
-                For MarkerA = 0 To 8 Step 1
-                    activeLocationMarker = MarkerA
+                For locationCount = 0 To 8 Step 1
+                    activeLocationMarker = locationCount
                     clsC10.GetProgrammedMotorLocation(activeLocationMarker)
-                Next MarkerA
+                Next locationCount
 
             End If
         Catch ex As Exception
@@ -337,17 +337,17 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub rboObjective1_CheckedChanged(sender As Object, e As EventArgs) Handles rboObjective1.CheckedChanged
-        Dim MarkerA As Integer
+        Dim locationCount As Integer
 
         Try
             If (blnReady = True And rboObjective1.Checked = True) Then
                 activeObjectiveMarker = 1
                 clsC10.SetObjectiveLensIndex(activeObjectiveMarker)
 
-                For MarkerA = 0 To 8 Step 1
-                    activeLocationMarker = MarkerA
+                For locationCount = 0 To 8 Step 1
+                    activeLocationMarker = locationCount
                     clsC10.GetProgrammedMotorLocation(activeLocationMarker)
-                Next MarkerA
+                Next locationCount
 
             End If
         Catch ex As Exception
@@ -356,17 +356,17 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub rboObjective2_CheckedChanged(sender As Object, e As EventArgs) Handles rboObjective2.CheckedChanged
-        Dim MarkerA As Integer
+        Dim locationCount As Integer
 
         Try
             If (blnReady = True And rboObjective2.Checked = True) Then
                 activeObjectiveMarker = 2
                 clsC10.SetObjectiveLensIndex(activeObjectiveMarker)
 
-                For MarkerA = 0 To 8 Step 1
-                    activeLocationMarker = MarkerA
+                For locationCount = 0 To 8 Step 1
+                    activeLocationMarker = locationCount
                     clsC10.GetProgrammedMotorLocation(activeLocationMarker)
-                Next MarkerA
+                Next locationCount
 
             End If
         Catch ex As Exception
@@ -375,17 +375,17 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub rboObjective3_CheckedChanged(sender As Object, e As EventArgs) Handles rboObjective3.CheckedChanged
-        Dim MarkerA As Integer
+        Dim locationCount As Integer
 
         Try
             If (blnReady = True And rboObjective3.Checked = True) Then
                 activeObjectiveMarker = 3
                 clsC10.SetObjectiveLensIndex(activeObjectiveMarker)
 
-                For MarkerA = 0 To 8 Step 1
-                    activeLocationMarker = MarkerA
+                For locationCount = 0 To 8 Step 1
+                    activeLocationMarker = locationCount
                     clsC10.GetProgrammedMotorLocation(activeLocationMarker)
-                Next MarkerA
+                Next locationCount
 
             End If
         Catch ex As Exception
@@ -394,17 +394,17 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub rboObjective4_CheckedChanged(sender As Object, e As EventArgs) Handles rboObjective4.CheckedChanged
-        Dim MarkerA As Integer
+        Dim locationCount As Integer
 
         Try
             If (blnReady = True And rboObjective4.Checked = True) Then
                 activeObjectiveMarker = 4
                 clsC10.SetObjectiveLensIndex(activeObjectiveMarker)
 
-                For MarkerA = 0 To 8 Step 1
-                    activeLocationMarker = MarkerA
+                For locationCount = 0 To 8 Step 1
+                    activeLocationMarker = locationCount
                     clsC10.GetProgrammedMotorLocation(activeLocationMarker)
-                Next MarkerA
+                Next locationCount
 
             End If
         Catch ex As Exception
@@ -414,17 +414,17 @@ Partial Public Class frmMain
 
 
     Private Sub rboObjective5_CheckedChanged(sender As Object, e As EventArgs) Handles rboObjective5.CheckedChanged
-        Dim MarkerA As Integer
+        Dim locationCount As Integer
 
         Try
             If (blnReady = True And rboObjective5.Checked = True) Then
                 activeObjectiveMarker = 5
                 clsC10.SetObjectiveLensIndex(activeObjectiveMarker)
 
-                For MarkerA = 0 To 8 Step 1
-                    activeLocationMarker = MarkerA
+                For locationCount = 0 To 8 Step 1
+                    activeLocationMarker = locationCount
                     clsC10.GetProgrammedMotorLocation(activeLocationMarker)
-                Next MarkerA
+                Next locationCount
             End If
         Catch ex As Exception
             MsgBox(ex.Message & vbNewLine & ex.StackTrace)
@@ -432,34 +432,34 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub rboObjective6_CheckedChanged(sender As Object, e As EventArgs) Handles rboObjective6.CheckedChanged
-        Dim MarkerA As Integer
+        Dim locationCount As Integer
 
         Try
             If (blnReady = True And rboObjective6.Checked = True) Then
                 activeObjectiveMarker = 6
                 clsC10.SetObjectiveLensIndex(activeObjectiveMarker)
 
-                For MarkerA = 0 To 8 Step 1
-                    activeLocationMarker = MarkerA
+                For locationCount = 0 To 8 Step 1
+                    activeLocationMarker = locationCount
                     clsC10.GetProgrammedMotorLocation(activeLocationMarker)
-                Next MarkerA
+                Next locationCount
             End If
         Catch ex As Exception
             MsgBox(ex.Message & vbNewLine & ex.StackTrace)
         End Try
     End Sub
     Private Sub rboObjective7_CheckedChanged(sender As Object, e As EventArgs) Handles rboObjective7.CheckedChanged
-        Dim MarkerA As Integer
+        Dim locationCount As Integer
 
         Try
             If (blnReady = True And rboObjective7.Checked = True) Then
                 activeObjectiveMarker = 7
                 clsC10.SetObjectiveLensIndex(activeObjectiveMarker)
 
-                For MarkerA = 0 To 8 Step 1
-                    activeLocationMarker = MarkerA
+                For locationCount = 0 To 8 Step 1
+                    activeLocationMarker = locationCount
                     clsC10.GetProgrammedMotorLocation(activeLocationMarker)
-                Next MarkerA
+                Next locationCount
             End If
         Catch ex As Exception
             MsgBox(ex.Message & vbNewLine & ex.StackTrace)
@@ -472,15 +472,15 @@ Partial Public Class frmMain
             If (blnReady = True And rboStepperStoreCoordinate.Checked = True) Then
                 ' Only the captions change. Store or recall is decided when a button is clicked,
                 ' from rboStepperStoreCoordinate and rboStepperRecallPosition.
-                btnStepperCoordinate0.ButtonText = btnString1
-                btnStepperCoordinate1.ButtonText = btnString1
-                btnStepperCoordinate2.ButtonText = btnString1
-                btnStepperCoordinate3.ButtonText = btnString1
-                btnStepperCoordinate4.ButtonText = btnString1
-                btnStepperCoordinate5.ButtonText = btnString1
-                btnStepperCoordinate6.ButtonText = btnString1
-                btnStepperCoordinate7.ButtonText = btnString1
-                btnStepperCoordinate8.ButtonText = btnString1
+                btnStepperCoordinate0.ButtonText = btnStringStore
+                btnStepperCoordinate1.ButtonText = btnStringStore
+                btnStepperCoordinate2.ButtonText = btnStringStore
+                btnStepperCoordinate3.ButtonText = btnStringStore
+                btnStepperCoordinate4.ButtonText = btnStringStore
+                btnStepperCoordinate5.ButtonText = btnStringStore
+                btnStepperCoordinate6.ButtonText = btnStringStore
+                btnStepperCoordinate7.ButtonText = btnStringStore
+                btnStepperCoordinate8.ButtonText = btnStringStore
             End If
         Catch ex As Exception
             MsgBox(ex.Message & vbNewLine & ex.StackTrace)
@@ -490,15 +490,15 @@ Partial Public Class frmMain
     Private Sub rboStepperRecallPosition_CheckedChanged(sender As Object, e As EventArgs) Handles rboStepperRecallPosition.CheckedChanged
         Try
             If (blnReady = True And rboStepperRecallPosition.Checked = True) Then
-                btnStepperCoordinate0.ButtonText = btnString0
-                btnStepperCoordinate1.ButtonText = btnString0
-                btnStepperCoordinate2.ButtonText = btnString0
-                btnStepperCoordinate3.ButtonText = btnString0
-                btnStepperCoordinate4.ButtonText = btnString0
-                btnStepperCoordinate5.ButtonText = btnString0
-                btnStepperCoordinate6.ButtonText = btnString0
-                btnStepperCoordinate7.ButtonText = btnString0
-                btnStepperCoordinate8.ButtonText = btnString0
+                btnStepperCoordinate0.ButtonText = btnStringRecall
+                btnStepperCoordinate1.ButtonText = btnStringRecall
+                btnStepperCoordinate2.ButtonText = btnStringRecall
+                btnStepperCoordinate3.ButtonText = btnStringRecall
+                btnStepperCoordinate4.ButtonText = btnStringRecall
+                btnStepperCoordinate5.ButtonText = btnStringRecall
+                btnStepperCoordinate6.ButtonText = btnStringRecall
+                btnStepperCoordinate7.ButtonText = btnStringRecall
+                btnStepperCoordinate8.ButtonText = btnStringRecall
             End If
         Catch ex As Exception
             MsgBox(ex.Message & vbNewLine & ex.StackTrace)
@@ -510,16 +510,16 @@ Partial Public Class frmMain
             If (blnReady = True And rboServoRecallPosition.Checked = True) Then
                 ' Captions only. Ten servo positions (0 to 9) against nine stepper locations (0 to
                 ' 8).
-                btnServoPosition0.ButtonText = btnString0
-                btnServoPosition1.ButtonText = btnString0
-                btnServoPosition2.ButtonText = btnString0
-                btnServoPosition3.ButtonText = btnString0
-                btnServoPosition4.ButtonText = btnString0
-                btnServoPosition5.ButtonText = btnString0
-                btnServoPosition6.ButtonText = btnString0
-                btnServoPosition7.ButtonText = btnString0
-                btnServoPosition8.ButtonText = btnString0
-                btnServoPosition9.ButtonText = btnString0
+                btnServoPosition0.ButtonText = btnStringRecall
+                btnServoPosition1.ButtonText = btnStringRecall
+                btnServoPosition2.ButtonText = btnStringRecall
+                btnServoPosition3.ButtonText = btnStringRecall
+                btnServoPosition4.ButtonText = btnStringRecall
+                btnServoPosition5.ButtonText = btnStringRecall
+                btnServoPosition6.ButtonText = btnStringRecall
+                btnServoPosition7.ButtonText = btnStringRecall
+                btnServoPosition8.ButtonText = btnStringRecall
+                btnServoPosition9.ButtonText = btnStringRecall
             End If
         Catch ex As Exception
             MsgBox(ex.Message & vbNewLine & ex.StackTrace)
@@ -529,16 +529,16 @@ Partial Public Class frmMain
     Private Sub rboServoStorePosition_CheckedChanged(sender As Object, e As EventArgs) Handles rboServoStorePosition.CheckedChanged
         Try
             If (blnReady = True And rboServoStorePosition.Checked = True) Then
-                btnServoPosition0.ButtonText = btnString1
-                btnServoPosition1.ButtonText = btnString1
-                btnServoPosition2.ButtonText = btnString1
-                btnServoPosition3.ButtonText = btnString1
-                btnServoPosition4.ButtonText = btnString1
-                btnServoPosition5.ButtonText = btnString1
-                btnServoPosition6.ButtonText = btnString1
-                btnServoPosition7.ButtonText = btnString1
-                btnServoPosition8.ButtonText = btnString1
-                btnServoPosition9.ButtonText = btnString1
+                btnServoPosition0.ButtonText = btnStringStore
+                btnServoPosition1.ButtonText = btnStringStore
+                btnServoPosition2.ButtonText = btnStringStore
+                btnServoPosition3.ButtonText = btnStringStore
+                btnServoPosition4.ButtonText = btnStringStore
+                btnServoPosition5.ButtonText = btnStringStore
+                btnServoPosition6.ButtonText = btnStringStore
+                btnServoPosition7.ButtonText = btnStringStore
+                btnServoPosition8.ButtonText = btnStringStore
+                btnServoPosition9.ButtonText = btnStringStore
             End If
         Catch ex As Exception
             MsgBox(ex.Message & vbNewLine & ex.StackTrace)

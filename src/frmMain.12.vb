@@ -323,7 +323,7 @@ Partial Public Class frmMain
         Try
 
             Dim strText As String = txtCommand.Text
-            Dim dummy As Integer
+            Dim motorSelect As Integer
 
             If strText.Length > 0 Then
                 'set motor mn related checks
@@ -373,8 +373,8 @@ Partial Public Class frmMain
                     'clear to proceed
                     Call clsC10.ReadC10("NULL", "NULL")
                     'call query of motor location
-                    dummy = CInt(strText.Substring(3, 1))
-                    strText = "Mo " + CStr(dummy)
+                    motorSelect = CInt(strText.Substring(3, 1))
+                    strText = "Mo " + CStr(motorSelect)
                     Call clsC10.SendC10(strText, True, "GET")
                 End If
 

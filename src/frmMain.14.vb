@@ -95,23 +95,23 @@ Partial Public Class frmMain
     ''' them in that motor's boxes. The array order is acceleration, speed limit, step size,
     ''' position tolerance, disable time, failure distance.
     ''' </summary>
-    Public Sub UpdateMotorPerformanceFields(ByVal mSelect As Integer, ByVal mPerformance As String())
+    Public Sub UpdateMotorPerformanceFields(ByVal motorSelect As Integer, ByVal performance As String())
         Try
             For i As Integer = 0 To 5
                 ' All six numbers are stored before any text box changes. If CDbl fails on entry
                 ' 3, entries 0 to 2 are already stored for this motor while its text boxes still
-                ' show the old values. mPerformance needs at least six entries. CDbl reads the
+                ' show the old values. performance needs at least six entries. CDbl reads the
                 ' text with the current culture's decimal separator.
-                motorPerformance(mSelect, i) = CDbl(mPerformance(i))
+                motorPerformance(motorSelect, i) = CDbl(performance(i))
             Next
-            Select Case mSelect
+            Select Case motorSelect
                 Case 0
-                    txtMotor0Acceleration.Text = mPerformance(0)
-                    txtMotor0SpeedLimit.Text = mPerformance(1)
-                    txtMotor0StepSize.Text = mPerformance(2)
-                    txtMotor0PositionTolerance.Text = mPerformance(3)
-                    txtMotor0DisableTime.Text = mPerformance(4)
-                    txtMotor0FailureDistance.Text = mPerformance(5)
+                    txtMotor0Acceleration.Text = performance(0)
+                    txtMotor0SpeedLimit.Text = performance(1)
+                    txtMotor0StepSize.Text = performance(2)
+                    txtMotor0PositionTolerance.Text = performance(3)
+                    txtMotor0DisableTime.Text = performance(4)
+                    txtMotor0FailureDistance.Text = performance(5)
                     txtMotor0Acceleration.Refresh()
                     txtMotor0SpeedLimit.Refresh()
                     txtMotor0StepSize.Refresh()
@@ -119,12 +119,12 @@ Partial Public Class frmMain
                     txtMotor0DisableTime.Refresh()
                     txtMotor0FailureDistance.Refresh()
                 Case 1
-                    txtMotor1Acceleration.Text = mPerformance(0)
-                    txtMotor1SpeedLimit.Text = mPerformance(1)
-                    txtMotor1StepSize.Text = mPerformance(2)
-                    txtMotor1PositionTolerance.Text = mPerformance(3)
-                    txtMotor1DisableTime.Text = mPerformance(4)
-                    txtMotor1FailureDistance.Text = mPerformance(5)
+                    txtMotor1Acceleration.Text = performance(0)
+                    txtMotor1SpeedLimit.Text = performance(1)
+                    txtMotor1StepSize.Text = performance(2)
+                    txtMotor1PositionTolerance.Text = performance(3)
+                    txtMotor1DisableTime.Text = performance(4)
+                    txtMotor1FailureDistance.Text = performance(5)
                     txtMotor1Acceleration.Refresh()
                     txtMotor1SpeedLimit.Refresh()
                     txtMotor1StepSize.Refresh()

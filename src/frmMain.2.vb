@@ -37,8 +37,8 @@ Partial Public Class frmMain
     Public blnMotorHomed() As Boolean = {False, False}
     Private blnPositionsCalculated As Boolean = False
     Private blnReady As Boolean = False
-    Private btnString0 As String = "Recall"
-    Private btnString1 As String = "Store"
+    Private btnStringRecall As String = "Recall"
+    Private btnStringStore As String = "Store"
     Private buttonGradientColor1 As Color = Color.White
     Private buttonGradientColor2 As Color = Color.LightGray
     ''' <summary>

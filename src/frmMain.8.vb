@@ -17,23 +17,23 @@ Partial Public Class frmMain
                 Dim strSysID As String = INIAccess.INIRead(strINIFile, "config", "sysid", "-1")
                 txtSystemID.Text = strSysID
 
-                Dim value1 As String = String.Empty
-                Dim value2 As String = String.Empty
+                Dim acceleration As String = String.Empty
+                Dim dutyCycle As String = String.Empty
                 ' Six servos (0 to 5), each with ten positions (0 to 9), read from keys such as
                 ' "servo3_pos7".
                 For servoCount As Integer = 0 To 5
                     'Set positions
-                    For tempCount As Integer = 0 To 9
+                    For positionCount As Integer = 0 To 9
                         ' The public markers are set before each device call, so they hold the
                         ' indices in use while that call runs.
                         activeServoMarker = servoCount
-                        value2 = INIAccess.INIRead(strINIFile, "servo", "servo" & servoCount & "_pos" & tempCount, "-1")
-                        clsC10.SetServoPositionDutyCycle(servoCount, tempCount, value2)
+                        dutyCycle = INIAccess.INIRead(strINIFile, "servo", "servo" & servoCount & "_pos" & positionCount, "-1")
+                        clsC10.SetServoPositionDutyCycle(servoCount, positionCount, dutyCycle)
                     Next
                     'set acceleration
-                    value1 = INIAccess.INIRead(strINIFile, "servo", "servo" & servoCount & "_acc", "-1")
+                    acceleration = INIAccess.INIRead(strINIFile, "servo", "servo" & servoCount & "_acc", "-1")
                     ' Acceleration is sent only after all ten positions for this servo.
-                    clsC10.SetServoAcceleration(servoCount, value1)
+                    clsC10.SetServoAcceleration(servoCount, acceleration)
                     'Read out last set point as feedback for INI file
                     clsC10.GetServoPositionDutyCycle(servoCount)
                     'read back dter from device
@@ -41,9 +41,9 @@ Partial Public Class frmMain
 
                 Next
 
-                Dim value As String = String.Empty
-                Dim Ax As Integer = 0
-                Dim Ay As Integer = 0
+                Dim locationName As String = String.Empty
+                Dim xCoord As Integer = 0
+                Dim yCoord As Integer = 0
                 ' Eight objectives times nine locations gives 72 programmed locations.
                 For objectiveCount As Integer = 0 To 7
                     activeObjectiveMarker = objectiveCount
@@ -53,12 +53,12 @@ Partial Public Class frmMain
                     For locationCount As Integer = 0 To 8
                         activeLocationMarker = locationCount
                         'read form initfile.
-                        value = INIAccess.INIRead(strINIFile, "aperture", "name" & locationCount, "-1")
-                        ' Ax and Ay are Integer, so the read result is converted on assignment.
+                        locationName = INIAccess.INIRead(strINIFile, "aperture", "name" & locationCount, "-1")
+                        ' xCoord and yCoord are Integer, so the read result is converted on assignment.
                         ' Text that cannot be converted throws and stops the load at this point.
-                        Ax = INIAccess.INIRead(strINIFile, "objective" & objectiveCount, "coord" & locationCount & "_x", "-1")
-                        Ay = INIAccess.INIRead(strINIFile, "objective" & objectiveCount, "coord" & locationCount & "_y", "-1")
-                        clsC10.ProgramMotorLocationAlt(locationCount, Ax, Ay, value)
+                        xCoord = INIAccess.INIRead(strINIFile, "objective" & objectiveCount, "coord" & locationCount & "_x", "-1")
+                        yCoord = INIAccess.INIRead(strINIFile, "objective" & objectiveCount, "coord" & locationCount & "_y", "-1")
+                        clsC10.ProgramMotorLocationAlt(locationCount, xCoord, yCoord, locationName)
                         'reading back value from device
                         clsC10.GetProgrammedMotorLocation(locationCount)
                     Next
@@ -98,73 +98,73 @@ Partial Public Class frmMain
                 clsC10.GetMotorPerformance(1)
 
 
-                Dim strTemp As String = String.Empty
+                Dim dichroicName As String = String.Empty
 
                 ' Dichroic names go into one flat index range of 29 slots. Servo 0 has 4 (0-3),
                 ' servo 1 has 4 (4-7), and servos 2, 3 and 4 have 7 each (8-14, 15-21, 22-28). For
                 ' example, "servo2_0" maps to 4 + 4 = 8. Servo 5 has no names.
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo0_0", "-1")
-                clsC10.SetDichroicName(0, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo0_1", "-1")
-                clsC10.SetDichroicName(1, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo0_2", "-1")
-                clsC10.SetDichroicName(2, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo0_3", "-1")
-                clsC10.SetDichroicName(3, strTemp)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo0_0", "-1")
+                clsC10.SetDichroicName(0, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo0_1", "-1")
+                clsC10.SetDichroicName(1, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo0_2", "-1")
+                clsC10.SetDichroicName(2, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo0_3", "-1")
+                clsC10.SetDichroicName(3, dichroicName)
 
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo1_0", "-1")
-                clsC10.SetDichroicName(4, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo1_1", "-1")
-                clsC10.SetDichroicName(5, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo1_2", "-1")
-                clsC10.SetDichroicName(6, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo1_3", "-1")
-                clsC10.SetDichroicName(7, strTemp)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo1_0", "-1")
+                clsC10.SetDichroicName(4, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo1_1", "-1")
+                clsC10.SetDichroicName(5, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo1_2", "-1")
+                clsC10.SetDichroicName(6, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo1_3", "-1")
+                clsC10.SetDichroicName(7, dichroicName)
 
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo2_0", "-1")
-                clsC10.SetDichroicName(8, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo2_1", "-1")
-                clsC10.SetDichroicName(9, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo2_2", "-1")
-                clsC10.SetDichroicName(10, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo2_3", "-1")
-                clsC10.SetDichroicName(11, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo2_4", "-1")
-                clsC10.SetDichroicName(12, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo2_5", "-1")
-                clsC10.SetDichroicName(13, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo2_6", "-1")
-                clsC10.SetDichroicName(14, strTemp)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo2_0", "-1")
+                clsC10.SetDichroicName(8, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo2_1", "-1")
+                clsC10.SetDichroicName(9, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo2_2", "-1")
+                clsC10.SetDichroicName(10, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo2_3", "-1")
+                clsC10.SetDichroicName(11, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo2_4", "-1")
+                clsC10.SetDichroicName(12, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo2_5", "-1")
+                clsC10.SetDichroicName(13, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo2_6", "-1")
+                clsC10.SetDichroicName(14, dichroicName)
 
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo3_0", "-1")
-                clsC10.SetDichroicName(15, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo3_1", "-1")
-                clsC10.SetDichroicName(16, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo3_2", "-1")
-                clsC10.SetDichroicName(17, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo3_3", "-1")
-                clsC10.SetDichroicName(18, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo3_4", "-1")
-                clsC10.SetDichroicName(19, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo3_5", "-1")
-                clsC10.SetDichroicName(20, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo3_6", "-1")
-                clsC10.SetDichroicName(21, strTemp)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo3_0", "-1")
+                clsC10.SetDichroicName(15, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo3_1", "-1")
+                clsC10.SetDichroicName(16, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo3_2", "-1")
+                clsC10.SetDichroicName(17, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo3_3", "-1")
+                clsC10.SetDichroicName(18, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo3_4", "-1")
+                clsC10.SetDichroicName(19, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo3_5", "-1")
+                clsC10.SetDichroicName(20, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo3_6", "-1")
+                clsC10.SetDichroicName(21, dichroicName)
 
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo4_0", "-1")
-                clsC10.SetDichroicName(22, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo4_1", "-1")
-                clsC10.SetDichroicName(23, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo4_2", "-1")
-                clsC10.SetDichroicName(24, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo4_3", "-1")
-                clsC10.SetDichroicName(25, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo4_4", "-1")
-                clsC10.SetDichroicName(26, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo4_5", "-1")
-                clsC10.SetDichroicName(27, strTemp)
-                strTemp = INIAccess.INIRead(strINIFile, "dichroic", "servo4_6", "-1")
-                clsC10.SetDichroicName(28, strTemp)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo4_0", "-1")
+                clsC10.SetDichroicName(22, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo4_1", "-1")
+                clsC10.SetDichroicName(23, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo4_2", "-1")
+                clsC10.SetDichroicName(24, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo4_3", "-1")
+                clsC10.SetDichroicName(25, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo4_4", "-1")
+                clsC10.SetDichroicName(26, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo4_5", "-1")
+                clsC10.SetDichroicName(27, dichroicName)
+                dichroicName = INIAccess.INIRead(strINIFile, "dichroic", "servo4_6", "-1")
+                clsC10.SetDichroicName(28, dichroicName)
 
                 'Reload the UI to reflect INI file values
                 ConfigureUI()

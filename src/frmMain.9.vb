@@ -21,8 +21,8 @@ Partial Public Class frmMain
     ''' array bounds raises an exception, and the catch below reports it.
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        Dim iPort As Integer
-        Dim iSampleCount As Integer
+        Dim i As Integer
+        Dim iPosition As Integer
         Dim iLocation As Integer
         Dim sPath As String
 
@@ -70,8 +70,8 @@ Partial Public Class frmMain
             sWriter.Flush()
             sWriter.Close()
 
-            For iPort = 0 To 8
-                INIWrite(sPath, "aperture", "name" & iPort, apertureNames(iPort))
+            For i = 0 To 8
+                INIWrite(sPath, "aperture", "name" & i, apertureNames(i))
             Next
 
             INIWrite(sPath, "config", "sysid", txtSystemID.Text.ToLower)
@@ -128,19 +128,19 @@ Partial Public Class frmMain
             ' The index is objective × 18 + 2 × location + axis, where x is 0 and y is 1. For
             ' example, objective 2, location 3, y gives 36 + 7 = 43. The last index written is 7 ×
             ' 18 + 17 = 143.
-            For iPort = 0 To 7
+            For i = 0 To 7
                 For iLocation = 0 To 8
-                    INIWrite(sPath, "objective" & iPort, "coord" & iLocation & "_x", CStr(objectiveCoordinates(iPort * 18 + (2 * iLocation + 0))))
-                    INIWrite(sPath, "objective" & iPort, "coord" & iLocation & "_y", CStr(objectiveCoordinates(iPort * 18 + (2 * iLocation + 1))))
+                    INIWrite(sPath, "objective" & i, "coord" & iLocation & "_x", CStr(objectiveCoordinates(i * 18 + (2 * iLocation + 0))))
+                    INIWrite(sPath, "objective" & i, "coord" & iLocation & "_y", CStr(objectiveCoordinates(i * 18 + (2 * iLocation + 1))))
                 Next
             Next
 
             ' Only slots 0 to 9 of each servo are written, followed by one _acc key per servo.
-            For iPort = 0 To 5
-                For iSampleCount = 0 To 9
-                    INIWrite(sPath, "servo", "servo" & iPort & "_pos" & iSampleCount, CStr(servoStoredDutyCycles(iPort, iSampleCount)))
+            For i = 0 To 5
+                For iPosition = 0 To 9
+                    INIWrite(sPath, "servo", "servo" & i & "_pos" & iPosition, CStr(servoStoredDutyCycles(i, iPosition)))
                 Next
-                INIWrite(sPath, "servo", "servo" & iPort & "_acc", CStr(servoStoredAccelerations(iPort)))
+                INIWrite(sPath, "servo", "servo" & i & "_acc", CStr(servoStoredAccelerations(i)))
             Next
 
             AvertControlFocus()
