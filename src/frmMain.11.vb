@@ -573,8 +573,8 @@ Partial Public Class frmMain
             Select Case strMode
                 Case Is = "ON"
                     'For Down-State command
-                    btn.ButtonGradientColor1 = System.Drawing.Color.FromArgb(CType(255, Byte), CType(199, Byte), CType(255, Byte), CType(203, Byte))
-                    btn.ButtonGradientColor2 = System.Drawing.Color.FromArgb(CType(255, Byte), CType(120, Byte), CType(206, Byte), CType(138, Byte))
+                    btn.ButtonGradientColor1 = System.Drawing.Color.FromArgb(255, 199, 255, 203)
+                    btn.ButtonGradientColor2 = System.Drawing.Color.FromArgb(255, 120, 206, 138)
                 Case Is = "OFF"
                     'For return from Down-State command
                     btn.ButtonGradientColor1 = buttonGradientColor1

@@ -277,7 +277,7 @@ Partial Public Class frmMain
             ' "07". Longer inputs and other modes are returned unchanged.
             Select Case mode
                 Case 0
-                    Select Case CStr(strInput).Length
+                    Select Case strInput.Length
                         Case 0
                             strPreZeroes = "0000"
                         Case 1
@@ -290,7 +290,7 @@ Partial Public Class frmMain
                             strPreZeroes = ""
                     End Select
                 Case 1
-                    Select Case CStr(strInput).Length
+                    Select Case strInput.Length
                         Case 0
                             strPreZeroes = "00"
                         Case 1
@@ -335,7 +335,7 @@ Partial Public Class frmMain
                 If strText.StartsWith("Pt") Then
                     ' The dichroic index is the one or two characters after "Pt " with a trailing
                     ' space trimmed, so "Pt 7" and "Pt 7 " give 7 and "Pt 12" gives 12.
-                    activeDichroicMarker = CInt(Mid(strText, 4, 2).TrimEnd(CChar(" ")))
+                    activeDichroicMarker = CInt(Mid(strText, 4, 2).TrimEnd(" "c))
                 End If
 
                 'send text command

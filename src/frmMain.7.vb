@@ -228,7 +228,7 @@ Partial Public Class frmMain
                 ' For example, start 1.5 gives positions 1.5, 1.508046875, … up to 1.54828125 at
                 ' position 6, or down to 1.45171875 when descending.
                 calculatedServoPositions(counter) = start + (counter * stepCoordinate)
-                UpdateServoPositionCalculatorListBox(0, "Position " & CType(counter, String) & " = " & FormatLength(3, calculatedServoPositions(counter)))
+                UpdateServoPositionCalculatorListBox(0, "Position " & counter & " = " & FormatLength(3, calculatedServoPositions(counter)))
             Next
 
             ' Indices up to 15 are written, so calculatedServoPositions must hold at least 16
@@ -250,7 +250,7 @@ Partial Public Class frmMain
             ' Clear all the locations beginning with the stored point selected
             Dim result As DialogResult
             ' Button1 is Yes, so pressing Enter confirms the clear.
-            result = MessageBox.Show("Clear stored positions for Servo " & CType(activeServoMarker, String) & "?", "Position Calculator", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+            result = MessageBox.Show("Clear stored positions for Servo " & activeServoMarker & "?", "Position Calculator", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
             If result = DialogResult.Yes Then
                 ' Repaints the area under the closed dialog before the hardware calls below block
                 ' the UI thread.
@@ -277,7 +277,7 @@ Partial Public Class frmMain
     Private Sub btnClearCoordinates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearCoordinates.Click
         Try
             Dim result As DialogResult
-            result = MessageBox.Show("Clear stored coordinates for Objective " & CType(activeObjectiveMarker, String) & "?", "Coordinate Calculator", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+            result = MessageBox.Show("Clear stored coordinates for Objective " & activeObjectiveMarker & "?", "Coordinate Calculator", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
             If result = DialogResult.Yes Then
                 Me.Refresh()
                 Dim i As Integer
