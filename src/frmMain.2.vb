@@ -1,7 +1,3 @@
-Imports com.dragonfly.VBsim
-Imports Confocal_Control.DragonConfocalComponents.GB
-Imports Confocal_Control.DragonConfocalComponents.GL
-
 Partial Public Class frmMain
 	Inherits System.Windows.Forms.Form
 
