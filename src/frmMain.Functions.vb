@@ -1,6 +1,8 @@
 Imports System
 Imports System.Threading
 Imports System.Math
+Imports System.Object
+Imports System.Single
 Imports dragonGL.dragonGL
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
