@@ -5,7 +5,7 @@ Partial Public Class frmMain
 
 #Region "Coordinate Recall and Storage Buttons"
 
-    Private Sub btnStepperPosition3_Click(sender As Object, e As EventArgs) Handles btnStepperCoordinate3.Click
+    Private Sub btnStepperCoordinate3_Click(sender As Object, e As EventArgs) Handles btnStepperCoordinate3.Click
         Try
             ' Set before the mode test, so the marker follows the last button pressed even when
             ' neither mode radio is checked.
@@ -28,7 +28,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub btnStepperPosition4_Click(sender As Object, e As EventArgs) Handles btnStepperCoordinate4.Click
+    Private Sub btnStepperCoordinate4_Click(sender As Object, e As EventArgs) Handles btnStepperCoordinate4.Click
         Try
             activeLocationMarker = 4
             If rboStepperRecallPosition.Checked Then
@@ -43,7 +43,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub btnStepperPosition5_Click(sender As Object, e As EventArgs) Handles btnStepperCoordinate5.Click
+    Private Sub btnStepperCoordinate5_Click(sender As Object, e As EventArgs) Handles btnStepperCoordinate5.Click
         Try
             activeLocationMarker = 5
             If rboStepperRecallPosition.Checked Then
@@ -58,7 +58,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub btnStepperPosition6_Click(sender As Object, e As EventArgs) Handles btnStepperCoordinate6.Click
+    Private Sub btnStepperCoordinate6_Click(sender As Object, e As EventArgs) Handles btnStepperCoordinate6.Click
         Try
             activeLocationMarker = 6
             If rboStepperRecallPosition.Checked Then
@@ -74,7 +74,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub btnStepperPosition7_Click(sender As Object, e As EventArgs) Handles btnStepperCoordinate7.Click
+    Private Sub btnStepperCoordinate7_Click(sender As Object, e As EventArgs) Handles btnStepperCoordinate7.Click
         Try
             activeLocationMarker = 7
             If rboStepperRecallPosition.Checked Then
@@ -89,7 +89,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub btnStepperPosition8_Click(sender As Object, e As EventArgs) Handles btnStepperCoordinate8.Click
+    Private Sub btnStepperCoordinate8_Click(sender As Object, e As EventArgs) Handles btnStepperCoordinate8.Click
         Try
             activeLocationMarker = 8
             If rboStepperRecallPosition.Checked Then

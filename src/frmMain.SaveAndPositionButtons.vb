@@ -458,7 +458,7 @@ Partial Public Class frmMain
     ''' The marker is set before the mode test, so it records the pressed coordinate even when
     ''' neither mode button is checked. Recall moves to the programmed location for that marker.
     ''' </summary>
-    Private Sub btnStepperPosition0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStepperCoordinate0.Click
+    Private Sub btnStepperCoordinate0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStepperCoordinate0.Click
         Try
             activeLocationMarker = 0
             If (rboStepperRecallPosition.Checked) Then
@@ -476,7 +476,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub btnStepperPosition1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStepperCoordinate1.Click
+    Private Sub btnStepperCoordinate1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStepperCoordinate1.Click
         Try
             activeLocationMarker = 1
             If (rboStepperRecallPosition.Checked) Then
@@ -492,7 +492,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub btnStepperPosition2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStepperCoordinate2.Click
+    Private Sub btnStepperCoordinate2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStepperCoordinate2.Click
         Try
             activeLocationMarker = 2
             If (rboStepperRecallPosition.Checked) Then

@@ -69,10 +69,9 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Despite its general name, this handler is wired only to tmrMotor0Homing.Tick; motor 1 has
-    ''' its own handler below, so changes to one are not picked up by the other.
+    ''' Motor 1 has its own handler below, so changes to one are not picked up by the other.
     ''' </summary>
-    Private Sub tmrMotorHoming_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrMotor0Homing.Tick
+    Private Sub tmrMotor0Homing_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrMotor0Homing.Tick
         Try
             'Motor0
             If blnMotorHomeCommandIssued(0) = True Then
