@@ -6,11 +6,6 @@ Imports Confocal_Control.clsConfocal10
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    ' Default values to be changed when clicked on on the GUI
-
-
-    ' Declare the clsConfocal10 object that stores hardware information
-
     'THIS REGION OF CODE ALIGNS APERTURES USING A TRIANGULATION SCHEME
 
     Private Sub btnCalculateApertureCoordinates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculateApertureCoordinates.Click

@@ -46,6 +46,7 @@ Partial Public Class frmMain
     Private coordinateCalculatorSelectedItem As String = String.Empty
     Private dichroicNames(31) As String
     Private flashIndex As Integer = 0
+    ' Declare the clsConfocal10 object that stores hardware information
     Public clsC10 As clsConfocal10 = New clsConfocal10
     Private motorPerformance(1, 5) As Double
     Private objectiveCoordinates(143) As Integer

@@ -1,10 +1,6 @@
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    'These variables hold the cached button colors and the flash state of the HOME buttons
-
-    'These variables track repetitions of the command-line command.
-
 #Region "Form-level Events"
 
     ''' <summary>

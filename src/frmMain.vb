@@ -177,6 +177,7 @@ Partial Public Class frmMain
 
 #End Region
 
+    'These variables track repetitions of the command-line command.
     ''' <summary>
     ''' The TimeSpan starts at TimeSpan.Zero and the Date fields start at Date.MinValue. Subtracting
     ''' one Date from another gives a TimeSpan, for example 09:15:00 minus 09:00:30 is 00:14:30.
