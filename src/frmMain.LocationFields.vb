@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Imports DragonGB
+Imports dragonGB
 Imports System.Drawing.Imaging
 Imports System.Windows.Forms
 Imports System.Drawing
