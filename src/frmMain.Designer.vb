@@ -883,12 +883,12 @@ Partial Class frmMain
         Me.rboServo3.UseVisualStyleBackColor = True
         'rboServo4
         Me.rboServo4.AutoSize = True
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
-        Me.InitializeComponentPart7()
-        Me.InitializeComponentPart8()
+        Me.InitializeServoLayout()
+        Me.InitializeStepperLayout()
+        Me.InitializeCoordinateLayout()
+        Me.InitializeObjectiveLayout()
+        Me.InitializeLocationLayout()
+        Me.InitializeDichroicLayout()
+        Me.InitializeFormLayout()
     End Sub
 End Class

@@ -3,7 +3,7 @@ Partial Public Class frmMain
 
 #Region " Windows Form Designer generated code "
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart7()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeDichroicLayout()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain))
         '
         'rboDescending

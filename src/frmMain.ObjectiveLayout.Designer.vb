@@ -3,7 +3,7 @@ Partial Public Class frmMain
 
 #Region " Windows Form Designer generated code "
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart5()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeObjectiveLayout()
 
     Me.txtMotor0Position48.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
     '
